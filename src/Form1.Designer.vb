@@ -180,7 +180,7 @@ Partial Class Form1
         '
         Me.lbPlayer.AutoSize = True
         Me.lbPlayer.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lbPlayer.ForeColor = System.Drawing.Color.Red
+        Me.lbPlayer.ForeColor = System.Drawing.Color.Yellow
         Me.lbPlayer.Location = New System.Drawing.Point(12, 394)
         Me.lbPlayer.Name = "lbPlayer"
         Me.lbPlayer.Size = New System.Drawing.Size(61, 16)

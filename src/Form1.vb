@@ -19,7 +19,30 @@ Public Class Form1
     ''' 1 or 2. This is also the value written into grid for the player's disc.
     ''' </summary>
     Dim turn As Integer = 1
+    ''' <summary>
+    ''' "TwoPlayer", "NetServer" or "NetClient", as Form2 hands it in.
+    ''' </summary>
+    Dim gameStyle As String
+    ''' <summary>
+    ''' The TCP port of a network game.
+    ''' </summary>
+    Const port As Integer = 4004
+    ''' <summary>
+    ''' The byte sent for Reset; a drop is sent as its column, 0 to 5.
+    ''' </summary>
+    Const resetMove As Integer = 255
+    Dim listener As Net.Sockets.TcpListener
+    Dim client As Net.Sockets.TcpClient
+    ''' <summary>
+    ''' The player this window plays in a network game: 1 on the server, 2 on the client.
+    ''' </summary>
+    Dim myPlayer As Integer
+    Dim WithEvents netTimer As New Timer
 
+    Public Sub New(ByVal gameStyle As String)
+        InitializeComponent()
+        Me.gameStyle = gameStyle
+    End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -28,9 +51,9 @@ Public Class Form1
 
 
         'generate png's
-        Dim inFoClear As New IO.FileInfo("yellow.png")
-        Dim inFoYellow As New IO.FileInfo("red.png")
-        Dim inFoRed As New IO.FileInfo("clear.png")
+        Dim inFoClear As New IO.FileInfo(IO.Path.Combine(path, "yellow.png"))
+        Dim inFoYellow As New IO.FileInfo(IO.Path.Combine(path, "red.png"))
+        Dim inFoRed As New IO.FileInfo(IO.Path.Combine(path, "clear.png"))
 
         'clear image
         If inFoRed.Exists = False Then
@@ -50,7 +73,7 @@ Public Class Form1
                 End With
 
             End With
-            bmp.Save("clear.png")
+            bmp.Save(IO.Path.Combine(path, "clear.png"))
         End If
 
 
@@ -70,7 +93,7 @@ Public Class Form1
                 End With
 
             End With
-            bmp.Save("yellow.png")
+            bmp.Save(IO.Path.Combine(path, "yellow.png"))
         End If
 
 
@@ -90,12 +113,12 @@ Public Class Form1
                 End With
 
             End With
-            bmp.Save("red.png")
+            bmp.Save(IO.Path.Combine(path, "red.png"))
         End If
 
         'set grid
         resetGame()
-
+        startNetwork()
 
     End Sub
 
@@ -123,8 +146,19 @@ Public Class Form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click
         ' The button Tag holds the column number as text ("0" to "5"). It is converted late-bound
-        ' to the Integer column index.
-        If addToGrid(sender.tag) = True Then
+        ' to the Integer column index. In a network game a Drop counts only on this window's own
+        ' turn, once the other side is connected.
+        If gameStyle <> "TwoPlayer" AndAlso (client Is Nothing OrElse turn <> myPlayer) Then Return
+        dropDisc(sender.tag)
+    End Sub
+
+    ''' <summary>
+    ''' Drops the disc of the player to move into column x, for a Drop here or a move from the
+    ''' other window of a network game; this window's own moves are sent to the other window.
+    ''' </summary>
+    Public Sub dropDisc(ByVal x As Integer)
+        If addToGrid(x) = True Then
+            If client IsNot Nothing And turn = myPlayer Then client.GetStream().WriteByte(x)
             writeGrid()
             ' Every checkWin call that finds a result also disables the drop buttons. Calling it
             ' several times here only repeats that.
@@ -149,9 +183,9 @@ Public Class Form1
 
         ' The three images are loaded from disk again on every redraw.
         Dim myArray(2) As Image
-        myArray(0) = Image.FromFile(path & "\clear.png")
-        myArray(1) = Image.FromFile(path & "\yellow.png")
-        myArray(2) = Image.FromFile(path & "\Red.png")
+        myArray(0) = Image.FromFile(IO.Path.Combine(path, "clear.png"))
+        myArray(1) = Image.FromFile(IO.Path.Combine(path, "yellow.png"))
+        myArray(2) = Image.FromFile(IO.Path.Combine(path, "red.png"))
 
         ' Each cell value indexes myArray, so grid values must stay 0 (empty), 1 or 2. PictureBox1
         ' is the bottom-left cell, and each run of seven boxes fills one column from bottom to
@@ -217,6 +251,7 @@ Public Class Form1
             turn = 1
             lbPlayer.ForeColor = Color.Yellow
         End If
+        lbPlayer.Text = "Player: " & turn
     End Sub
 
     Public Function addToGrid(ByVal x As Integer) As Boolean
@@ -332,6 +367,57 @@ Public Class Form1
 
     Private Sub btnReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReset.Click
         resetGame()
+        If client IsNot Nothing Then client.GetStream().WriteByte(resetMove)
+    End Sub
+
+    ''' <summary>
+    ''' The server listens for the other player; the client asks for the server's address and
+    ''' joins it. netTimer then takes the connection and the other side's moves.
+    ''' </summary>
+    Public Sub startNetwork()
+        If gameStyle = "NetServer" Then
+            myPlayer = 1
+            listener = New Net.Sockets.TcpListener(Net.IPAddress.Any, port)
+            listener.Start()
+        ElseIf gameStyle = "NetClient" Then
+            myPlayer = 2
+            Dim address As String = InputBox("Server address:", "Connect 4", "localhost")
+            Try
+                client = New Net.Sockets.TcpClient(address, port)
+            Catch ex As Exception
+                MsgBox("Cannot connect to " & address)
+                ' Closed once Load is over: Mono ignores a Close during Load.
+                BeginInvoke(New MethodInvoker(AddressOf Close))
+                Return
+            End Try
+        Else
+            Return
+        End If
+        netTimer.Interval = 100
+        netTimer.Start()
+    End Sub
+
+    Private Sub netTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles netTimer.Tick
+        If client Is Nothing Then
+            If Not listener.Pending() Then Return
+            ' Only the first client plays: the listener stops, and later ones are refused.
+            client = listener.AcceptTcpClient()
+            listener.Stop()
+        End If
+        Do While client.Available > 0
+            Dim move As Integer = client.GetStream().ReadByte()
+            If move = resetMove Then
+                resetGame()
+            Else
+                dropDisc(move)
+            End If
+        Loop
+    End Sub
+
+    Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        netTimer.Stop()
+        If client IsNot Nothing Then client.Close()
+        If listener IsNot Nothing Then listener.Stop()
     End Sub
     Private Sub btnAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAbout.Click
         MessageBox.Show("This Program was created out of pure bordom..." & vbCrLf & "If you like this program please visit my site at http://games.example" & vbCrLf & "Thanks for using Sample Porgrams, Sam :)", "About Connect 4", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
