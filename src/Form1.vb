@@ -181,11 +181,13 @@ Public Class Form1
     Public Sub writeGrid()
         lbPlayer.Text = "Player: " & turn
 
-        ' The three images are loaded from disk again on every redraw.
-        Dim myArray(2) As Image
-        myArray(0) = Image.FromFile(IO.Path.Combine(path, "clear.png"))
-        myArray(1) = Image.FromFile(IO.Path.Combine(path, "yellow.png"))
-        myArray(2) = Image.FromFile(IO.Path.Combine(path, "red.png"))
+        ' The three images are loaded from disk on the first redraw and kept for the next ones.
+        Static myArray(2) As Image
+        If myArray(0) Is Nothing Then
+            myArray(0) = Image.FromFile(IO.Path.Combine(path, "clear.png"))
+            myArray(1) = Image.FromFile(IO.Path.Combine(path, "yellow.png"))
+            myArray(2) = Image.FromFile(IO.Path.Combine(path, "red.png"))
+        End If
 
         ' Each cell value indexes myArray, so grid values must stay 0 (empty), 1 or 2. PictureBox1
         ' is the bottom-left cell, and each run of seven boxes fills one column from bottom to

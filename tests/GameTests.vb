@@ -71,7 +71,11 @@ Public Class GameTests
         For Each name In {"clear.png", "yellow.png", "red.png"}
             IO.File.Delete(IO.Path.Combine(Application.StartupPath, name))
         Next
+        ' Started from another folder, the discs still go next to the program.
+        Dim folder = Environment.CurrentDirectory
+        Environment.CurrentDirectory = IO.Path.GetTempPath()
         Dim frm = newGame()
+        Environment.CurrentDirectory = folder
         For Each name In {"clear.png", "yellow.png", "red.png"}
             Using image = Drawing.Image.FromFile(IO.Path.Combine(Application.StartupPath, name))
                 Assert.Equal(frm.PictureBox1.Size, image.Size)
