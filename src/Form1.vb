@@ -51,12 +51,12 @@ Public Class Form1
 
 
         'generate png's
-        Dim inFoClear As New IO.FileInfo(IO.Path.Combine(path, "yellow.png"))
-        Dim inFoYellow As New IO.FileInfo(IO.Path.Combine(path, "red.png"))
-        Dim inFoRed As New IO.FileInfo(IO.Path.Combine(path, "clear.png"))
+        Dim inFoYellow As New IO.FileInfo(IO.Path.Combine(path, "yellow.png"))
+        Dim inFoRed As New IO.FileInfo(IO.Path.Combine(path, "red.png"))
+        Dim inFoClear As New IO.FileInfo(IO.Path.Combine(path, "clear.png"))
 
         'clear image
-        If inFoRed.Exists = False Then
+        If inFoClear.Exists = False Then
             ' The bitmap takes its size from PictureBox1, so every generated disc fits one 47x46
             ' cell.
             Dim bmp As New Bitmap(PictureBox1.Width, PictureBox1.Height)
@@ -78,7 +78,7 @@ Public Class Form1
 
 
         'yellow image
-        If inFoClear.Exists = False Then
+        If inFoYellow.Exists = False Then
             Dim bmp As New Bitmap(PictureBox1.Width, PictureBox1.Height)
             With bmp
                 Dim G As Graphics = Graphics.FromImage(bmp)
@@ -98,7 +98,7 @@ Public Class Form1
 
 
         'red image
-        If inFoYellow.Exists = False Then
+        If inFoRed.Exists = False Then
             Dim bmp As New Bitmap(PictureBox1.Width, PictureBox1.Height)
             With bmp
                 Dim G As Graphics = Graphics.FromImage(bmp)
