@@ -137,8 +137,8 @@ Public Class Form1
     End Sub
 
     Public Sub resetGrid()
-        For x As Object = 0 To grid.GetUpperBound(0)
-            For y As Object = 0 To grid.GetUpperBound(1)
+        For x As Integer = 0 To grid.GetUpperBound(0)
+            For y As Integer = 0 To grid.GetUpperBound(1)
                 grid(x, y) = 0
             Next
         Next
@@ -269,7 +269,7 @@ Public Class Form1
 
         ' Scans down from the second-highest cell and drops the disc on top of the first disc it
         ' finds. For example, if cells 0 to 2 are filled, it stops at y = 2 and writes y = 3.
-        For y As Object = 5 To 0 Step -1
+        For y As Integer = 5 To 0 Step -1
             If grid(x, y) <> 0 Then
                 grid(x, y + 1) = turn
                 Return True
